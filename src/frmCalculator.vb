@@ -1,0 +1,754 @@
+Imports System.Drawing.Printing
+
+Partial Public Class frmCalculator
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Draws the whole appraisal on a single page at x = 100. Lines start at y = 100 and step 30
+    ''' apart, so the last line sits at 800. Every value is read from the controls as they are now.
+    ''' If the inputs change after the score was computed, the printout no longer matches the
+    ''' printed DVI and dollar figures.
+    ''' </summary>
+    Private Sub PrintPageHandler(ByVal sender As Object, ByVal args As PrintPageEventArgs)
+
+        ' The title rebuilds the full address from the name box and the extension box, so the name
+        ' box is expected to hold the name without a prefix or extension.
+        args.Graphics.DrawString("Domain Value Index (DVI) for: www." & txtUrl.Text & "." & ComboBox1.Text, New Font("Arial", 14, FontStyle.Bold), Brushes.Black, 100, 100)
+        args.Graphics.DrawString("Appraisal Number: " & txtNumber.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 140)
+        args.Graphics.DrawString("Appraiser's Name: " & txtName.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 170)
+        args.Graphics.DrawString("Comments: " & txtComments.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 200)
+        ' Each industry line prints the option's Boolean state, which shows as True or False, not
+        ' the industry's score.
+        args.Graphics.DrawString("Business Industry: " & optBusiness.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 230)
+        args.Graphics.DrawString("General Industry: " & optGeneral.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 260)
+        args.Graphics.DrawString("Adult Industry: " & optAdult.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 290)
+        args.Graphics.DrawString("Personal Industry: " & optPersonal.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 320)
+        args.Graphics.DrawString("Hobby Industry: " & optHobby.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 350)
+        args.Graphics.DrawString("News Industry: " & optNews.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 380)
+        args.Graphics.DrawString("Entertainment Industry: " & optEntertainment.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 410)
+        args.Graphics.DrawString("Science Industry: " & optScience.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 440)
+        args.Graphics.DrawString("Travel Industry: " & optTravel.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 470)
+        args.Graphics.DrawString("Sports Industry: " & optSports.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 500)
+        args.Graphics.DrawString("Affiliate Industry: " & optAffiliate.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 530)
+        args.Graphics.DrawString("Portal Industry: " & optPortal.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 560)
+        args.Graphics.DrawString("Spelling: " & NumericSpelling.Value, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 590)
+        args.Graphics.DrawString("Applicability: " & NumericApplicability.Value, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 620)
+        args.Graphics.DrawString("Word Count: " & NumericWordCount.Value, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 650)
+        args.Graphics.DrawString("Population: " & NumericPopulation.Value, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 680)
+        args.Graphics.DrawString("Abbreviations: " & RadioAbbreviations.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 710)
+        args.Graphics.DrawString("Hyphenations: " & RadioHyphenations.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 740)
+        ' TotalDVI and TotalDollar are only set by ToolStripButton3_Click. Printing before that
+        ' handler runs prints whatever those fields already hold.
+        args.Graphics.DrawString("Domain DVI Value: " & Val(TotalDVI), New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 770)
+        args.Graphics.DrawString("Domain Estimated Value: $" & Val(TotalDollar), New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 800)
+
+    End Sub
+    ''' <summary>
+    ''' Opens on the entry view only. Panel17 is not set here, so its designer visibility stands
+    ''' until a toolbar button changes it.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Me.Text = "Domain Value Calculator " & Chr(&HA9) & " 2007 Bluefield Apps"
+
+        TableLayoutPanel1.Visible = True
+        GroupBox1.Visible = False
+        TableLayoutPanel2.Visible = False
+        Panel8.Visible = False
+        Panel19.Visible = False
+        txtFloating.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Focus has to move to the floating box before SendKeys, because SendKeys types into whichever
+    ''' control has focus. Letter keys send their caption, so the Shift keys decide the case that
+    ''' gets typed.
+    ''' </summary>
+    Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
+        txtFloating.Focus()
+        SendKeys.Send(btn1.Text)
+    End Sub
+
+    Private Sub TableLayoutPanel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TableLayoutPanel1.Paint
+
+    End Sub
+
+    ''' <summary>
+    ''' Shows the entry view. Button44_Click sets the same visibility, so both stay in step only if
+    ''' edited together.
+    ''' </summary>
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        TableLayoutPanel1.Visible = True
+        GroupBox1.Visible = False
+        TableLayoutPanel2.Visible = False
+        Panel8.Visible = False
+        Panel19.Visible = True
+        Panel17.Visible = False
+        txtFloating.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Shows the group box view and hides the entry view and the floating box.
+    ''' </summary>
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        TableLayoutPanel1.Visible = False
+        GroupBox1.Visible = True
+        TableLayoutPanel2.Visible = True
+        Panel8.Visible = False
+        Panel19.Visible = False
+        Panel17.Visible = False
+        txtFloating.Visible = False
+    End Sub
+
+    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
+
+    End Sub
+
+    ''' <summary>
+    ''' Switches to the results view and computes the score. The total is the sum of eight parts:
+    ''' length, words, industry, applicability, population, spelling, abbreviations and hyphens.
+    ''' </summary>
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        TableLayoutPanel1.Visible = False
+        GroupBox1.Visible = False
+        TableLayoutPanel2.Visible = False
+        Panel8.Visible = True
+        Panel19.Visible = False
+        Panel17.Visible = False
+        txtFloating.Visible = False
+
+        ' Shorter names score higher, at 2 points off per character from 200. A 10-character name
+        ' scores 180 and a 100-character name scores 0. Anything longer goes negative.
+        txtCharacterCount.Text = 200 - 2 * Val(txtUrl.TextLength)
+        ' Each word costs 20 points from 200. Three words score 140 and ten words score 0.
+        txtWordCount.Text = 200 - 20 * Val(NumericWordCount.Value)
+
+        ' Each option sets its own industry score, from 90 for General up to 200 for Business. If
+        ' no option is checked, the box keeps the value it held before, and that value still goes
+        ' into the total.
+        If optBusiness.Checked = True Then
+            txtIndustryScore.Text = 200
+        End If
+        If optGeneral.Checked = True Then
+            txtIndustryScore.Text = 90
+        End If
+        If optAdult.Checked = True Then
+            txtIndustryScore.Text = 170
+        End If
+        If optPersonal.Checked = True Then
+            txtIndustryScore.Text = 100
+        End If
+        If optHobby.Checked = True Then
+            txtIndustryScore.Text = 110
+        End If
+        If optNews.Checked = True Then
+            txtIndustryScore.Text = 160
+        End If
+        If optEntertainment.Checked = True Then
+            txtIndustryScore.Text = 180
+        End If
+        If optScience.Checked = True Then
+            txtIndustryScore.Text = 150
+        End If
+        If optTravel.Checked = True Then
+            txtIndustryScore.Text = 190
+        End If
+        If optSports.Checked = True Then
+            txtIndustryScore.Text = 140
+        End If
+        If optAffiliate.Checked = True Then
+            txtIndustryScore.Text = 130
+        End If
+        If optPortal.Checked = True Then
+            txtIndustryScore.Text = 120
+        End If
+
+
+        ' These three inputs are simply doubled. A spin value of 50 adds 100 points.
+        txtApplicabilityScore.Text = 2 * Val(NumericApplicability.Value)
+        txtPopulationScore.Text = 2 * Val(NumericPopulation.Value)
+        txtSpellingScore.Text = 2 * Val(NumericSpelling.Value)
+
+        ' Abbreviations and hyphens each swing the total by 100: -50 when present, +50 when
+        ' absent.
+        If RadioAbbreviations.Checked = True Then
+            txtAbbreviationScore.Text = -50
+        Else : txtAbbreviationScore.Text = 50
+        End If
+
+        If RadioHyphenations.Checked = True Then
+            txtHyphenationScore.Text = -50
+        Else : txtHyphenationScore.Text = 50
+        End If
+
+        'math for total sum of points
+        TotalDVI = Val(txtCharacterCount.Text) + Val(txtWordCount.Text) + Val(txtIndustryScore.Text) + Val(txtApplicabilityScore.Text) + Val(txtPopulationScore.Text) + Val(txtSpellingScore.Text) + Val(txtAbbreviationScore.Text) + Val(txtHyphenationScore.Text)
+
+        'response text display for total sum of points
+        lblDVI.Text = "Total Score DVI (Domain Value Index) = " & Val(TotalDVI)
+
+        'math for estimated value conversion with user option set to .COM domain value
+        If ComboBox1.Text = "com" Then
+            ' .com is the base rate of 15 dollars per DVI point. A DVI of 600 gives $9000. The
+            ' other extensions scale this same rate by a fraction. If the extension matches none
+            ' of the listed values, TotalDollar keeps its previous value.
+            TotalDollar = Val(TotalDVI) * 15
+        End If
+
+        If ComboBox1.Text = "net" Then
+            ' .net is worth 90% of .com, so a DVI of 600 gives $8100.
+            TotalDollar = Val(TotalDVI) * 15 * 0.9
+        End If
+
+        If ComboBox1.Text = "info" Then
+            ' .info is worth 60% of .com, so a DVI of 600 gives $5400.
+            TotalDollar = Val(TotalDVI) * 15 * 0.6
+        End If
+
+        'math for estimated value conversion with user option set to .ORG domain value
+        If ComboBox1.Text = "org" Then
+            ' A DVI of 600 gives $7200.
+            TotalDollar = Val(TotalDVI) * 15 * 0.8
+        End If
+
+        'math for estimated value conversion with user option set to .BIZ domain value
+        If ComboBox1.Text = "biz" Then
+            ' A DVI of 600 gives $6300.
+            TotalDollar = Val(TotalDVI) * 15 * 0.7
+        End If
+
+        'math for estimated value conversion with user option set to .NAME domain value
+        If ComboBox1.Text = "name" Then
+            ' A DVI of 600 gives $4500.
+            TotalDollar = Val(TotalDVI) * 15 * 0.5
+        End If
+
+        'math for estimated value conversion with user option set to .MOBI domain value
+        If ComboBox1.Text = "mobi" Then
+            ' .mobi uses the same 90% factor as .net.
+            TotalDollar = Val(TotalDVI) * 15 * 0.9
+        End If
+
+        'response text display for estimated value conversion
+        lblValue.Text = "." & ComboBox1.Text & " Estimated Value $" & Val(TotalDollar)
+
+        ' The totals are copied into text boxes so the results view shows the same figures as the
+        ' labels.
+        txtDVI.Text = Val(TotalDVI)
+        txtValue.Text = Val(TotalDollar)
+    End Sub
+
+    ''' <summary>
+    ''' Hides the entry view but keeps Panel19 shown, unlike ToolStripButton1.
+    ''' </summary>
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        TableLayoutPanel1.Visible = False
+        GroupBox1.Visible = False
+        TableLayoutPanel2.Visible = False
+        Panel8.Visible = False
+        Panel19.Visible = True
+        Panel17.Visible = False
+        txtFloating.Visible = False
+    End Sub
+
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
+        TableLayoutPanel1.Visible = True
+        GroupBox1.Visible = False
+        TableLayoutPanel2.Visible = False
+        Panel8.Visible = False
+        Panel19.Visible = True
+        Panel17.Visible = False
+        txtFloating.Visible = False
+    End Sub
+
+    Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' For a mouse click, Click is raised before MouseClick. The box hidden here is therefore shown
+    ''' again by txtNumber_MouseClick.
+    ''' </summary>
+    Private Sub txtNumber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNumber.Click
+        txtFloating.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Lays the floating box over txtNumber so the on-screen keyboard types into it.
+    ''' </summary>
+    Private Sub txtNumber_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtNumber.MouseClick
+        ' Tag records which field the floating box was opened for.
+        txtFloating.Tag = "txtNumber"
+        ' Starts the floating box with the field's current text so typing continues from it.
+        txtFloating.Text = txtNumber.Text
+        txtFloating.Visible = True
+        txtFloating.Focus()
+        ' txtNumber.Left and Top are relative to its own container. If that layout moves, the
+        ' fixed offsets here and below have to be rechecked.
+        txtFloating.Left = txtNumber.Left + 39
+        txtFloating.Width = txtNumber.Width
+        txtFloating.Height = txtNumber.Height
+        txtFloating.Top = txtNumber.Top + 44 + Val(TableLayoutPanel1.Top) - 3
+
+    End Sub
+
+    Private Sub btnA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnA.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnA.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Flips each letter key's caption on its own, based on its current text. All letters stay the
+    ''' same case only if they start the same case.
+    ''' </summary>
+    Private Sub btnShift1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShift1.Click
+        If btnA.Text = "A" Then
+            btnA.Text = "a"
+        Else
+            btnA.Text = "A"
+        End If
+
+        If btnB.Text = "B" Then
+            btnB.Text = "b"
+        Else
+            btnB.Text = "B"
+        End If
+
+        If btnC.Text = "C" Then
+            btnC.Text = "c"
+        Else
+            btnC.Text = "C"
+        End If
+
+        If btnD.Text = "D" Then
+            btnD.Text = "d"
+        Else
+            btnD.Text = "D"
+        End If
+
+        If btnE.Text = "E" Then
+            btnE.Text = "e"
+        Else
+            btnE.Text = "E"
+        End If
+
+        If btnF.Text = "F" Then
+            btnF.Text = "f"
+        Else
+            btnF.Text = "F"
+        End If
+
+        If btnG.Text = "G" Then
+            btnG.Text = "g"
+        Else
+            btnG.Text = "G"
+        End If
+
+        If btnH.Text = "H" Then
+            btnH.Text = "h"
+        Else
+            btnH.Text = "H"
+        End If
+
+        If btnI.Text = "I" Then
+            btnI.Text = "i"
+        Else
+            btnI.Text = "I"
+        End If
+
+        If btnJ.Text = "J" Then
+            btnJ.Text = "j"
+        Else
+            btnJ.Text = "J"
+        End If
+
+        If btnK.Text = "K" Then
+            btnK.Text = "k"
+        Else
+            btnK.Text = "K"
+        End If
+
+        If btnL.Text = "L" Then
+            btnL.Text = "l"
+        Else
+            btnL.Text = "L"
+        End If
+
+        If btnM.Text = "M" Then
+            btnM.Text = "m"
+        Else
+            btnM.Text = "M"
+        End If
+
+        If btnN.Text = "N" Then
+            btnN.Text = "n"
+        Else
+            btnN.Text = "N"
+        End If
+
+        If btnO.Text = "O" Then
+            btnO.Text = "o"
+        Else
+            btnO.Text = "O"
+        End If
+
+        If btnP.Text = "P" Then
+            btnP.Text = "p"
+        Else
+            btnP.Text = "P"
+        End If
+
+        If btnQ.Text = "Q" Then
+            btnQ.Text = "q"
+        Else
+            btnQ.Text = "Q"
+        End If
+
+        If btnR.Text = "R" Then
+            btnR.Text = "r"
+        Else
+            btnR.Text = "R"
+        End If
+
+        If btnS.Text = "S" Then
+            btnS.Text = "s"
+        Else
+            btnS.Text = "S"
+        End If
+
+        If btnT.Text = "T" Then
+            btnT.Text = "t"
+        Else
+            btnT.Text = "T"
+        End If
+
+        If btnU.Text = "U" Then
+            btnU.Text = "u"
+        Else
+            btnU.Text = "U"
+        End If
+
+        If btnV.Text = "V" Then
+            btnV.Text = "v"
+        Else
+            btnV.Text = "V"
+        End If
+
+        If btnW.Text = "W" Then
+            btnW.Text = "w"
+        Else
+            btnW.Text = "W"
+        End If
+
+        If btnX.Text = "X" Then
+            btnX.Text = "x"
+        Else
+            btnX.Text = "X"
+        End If
+
+        If btnY.Text = "Y" Then
+            btnY.Text = "y"
+        Else
+            btnY.Text = "Y"
+        End If
+
+        If btnZ.Text = "Z" Then
+            btnZ.Text = "z"
+        Else
+            btnZ.Text = "Z"
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Same toggle as btnShift1_Click. Both Shift keys must be kept identical, or pressing one then
+    ''' the other leaves the letters in mixed case.
+    ''' </summary>
+    Private Sub btnShift2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShift2.Click
+        If btnA.Text = "A" Then
+            btnA.Text = "a"
+        Else
+            btnA.Text = "A"
+        End If
+
+        If btnB.Text = "B" Then
+            btnB.Text = "b"
+        Else
+            btnB.Text = "B"
+        End If
+
+        If btnC.Text = "C" Then
+            btnC.Text = "c"
+        Else
+            btnC.Text = "C"
+        End If
+
+        If btnD.Text = "D" Then
+            btnD.Text = "d"
+        Else
+            btnD.Text = "D"
+        End If
+
+        If btnE.Text = "E" Then
+            btnE.Text = "e"
+        Else
+            btnE.Text = "E"
+        End If
+
+        If btnF.Text = "F" Then
+            btnF.Text = "f"
+        Else
+            btnF.Text = "F"
+        End If
+
+        If btnG.Text = "G" Then
+            btnG.Text = "g"
+        Else
+            btnG.Text = "G"
+        End If
+
+        If btnH.Text = "H" Then
+            btnH.Text = "h"
+        Else
+            btnH.Text = "H"
+        End If
+
+        If btnI.Text = "I" Then
+            btnI.Text = "i"
+        Else
+            btnI.Text = "I"
+        End If
+
+        If btnJ.Text = "J" Then
+            btnJ.Text = "j"
+        Else
+            btnJ.Text = "J"
+        End If
+
+        If btnK.Text = "K" Then
+            btnK.Text = "k"
+        Else
+            btnK.Text = "K"
+        End If
+
+        If btnL.Text = "L" Then
+            btnL.Text = "l"
+        Else
+            btnL.Text = "L"
+        End If
+
+        If btnM.Text = "M" Then
+            btnM.Text = "m"
+        Else
+            btnM.Text = "M"
+        End If
+
+        If btnN.Text = "N" Then
+            btnN.Text = "n"
+        Else
+            btnN.Text = "N"
+        End If
+
+        If btnO.Text = "O" Then
+            btnO.Text = "o"
+        Else
+            btnO.Text = "O"
+        End If
+
+        If btnP.Text = "P" Then
+            btnP.Text = "p"
+        Else
+            btnP.Text = "P"
+        End If
+
+        If btnQ.Text = "Q" Then
+            btnQ.Text = "q"
+        Else
+            btnQ.Text = "Q"
+        End If
+
+        If btnR.Text = "R" Then
+            btnR.Text = "r"
+        Else
+            btnR.Text = "R"
+        End If
+
+        If btnS.Text = "S" Then
+            btnS.Text = "s"
+        Else
+            btnS.Text = "S"
+        End If
+
+        If btnT.Text = "T" Then
+            btnT.Text = "t"
+        Else
+            btnT.Text = "T"
+        End If
+
+        If btnU.Text = "U" Then
+            btnU.Text = "u"
+        Else
+            btnU.Text = "U"
+        End If
+
+        If btnV.Text = "V" Then
+            btnV.Text = "v"
+        Else
+            btnV.Text = "V"
+        End If
+
+        If btnW.Text = "W" Then
+            btnW.Text = "w"
+        Else
+            btnW.Text = "W"
+        End If
+
+        If btnX.Text = "X" Then
+            btnX.Text = "x"
+        Else
+            btnX.Text = "X"
+        End If
+
+        If btnY.Text = "Y" Then
+            btnY.Text = "y"
+        Else
+            btnY.Text = "Y"
+        End If
+
+        If btnZ.Text = "Z" Then
+            btnZ.Text = "z"
+        Else
+            btnZ.Text = "Z"
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Digit keys send a fixed character rather than their caption, so Shift does not affect them.
+    ''' </summary>
+    Private Sub btn11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn11.Click
+        txtFloating.Focus()
+        SendKeys.Send("1")
+    End Sub
+
+    Private Sub btn22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn22.Click
+        txtFloating.Focus()
+        SendKeys.Send("2")
+    End Sub
+
+    Private Sub btn33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn33.Click
+        txtFloating.Focus()
+        SendKeys.Send("3")
+    End Sub
+
+    Private Sub btn44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn44.Click
+        txtFloating.Focus()
+        SendKeys.Send("4")
+    End Sub
+
+    Private Sub btn55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn55.Click
+        txtFloating.Focus()
+        SendKeys.Send("5")
+    End Sub
+
+    Private Sub btn66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn66.Click
+        txtFloating.Focus()
+        SendKeys.Send("6")
+    End Sub
+
+    Private Sub btn77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn77.Click
+        txtFloating.Focus()
+        SendKeys.Send("7")
+    End Sub
+
+    Private Sub btn88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn88.Click
+        txtFloating.Focus()
+        SendKeys.Send("8")
+    End Sub
+
+    Private Sub btn99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn99.Click
+        txtFloating.Focus()
+        SendKeys.Send("9")
+    End Sub
+
+    Private Sub btn00_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn00.Click
+        txtFloating.Focus()
+        SendKeys.Send("0")
+    End Sub
+
+    Private Sub btnQ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQ.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnQ.Text)
+    End Sub
+
+    Private Sub btnW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnW.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnW.Text)
+    End Sub
+
+    Private Sub btnE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnE.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnE.Text)
+    End Sub
+
+    Private Sub btnR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnR.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnR.Text)
+    End Sub
+
+    Private Sub btnT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnT.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnT.Text)
+    End Sub
+
+    Private Sub btnY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnY.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnY.Text)
+    End Sub
+
+    Private Sub btnU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnU.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnU.Text)
+    End Sub
+
+    Private Sub btnI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnI.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnI.Text)
+    End Sub
+
+    Private Sub btnO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnO.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnO.Text)
+    End Sub
+
+    Private Sub btnP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnP.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnP.Text)
+    End Sub
+
+    Private Sub btnS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnS.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnS.Text)
+    End Sub
+
+    Private Sub btnD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnD.Text)
+    End Sub
+
+    Private Sub btnF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnF.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnF.Text)
+    End Sub
+
+    Private Sub btnG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnG.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnG.Text)
+    End Sub
+
+    Private Sub btnH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnH.Click
+        txtFloating.Focus()
+        SendKeys.Send(btnH.Text)
+    End Sub
+
+End Class
