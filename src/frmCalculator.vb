@@ -3,6 +3,10 @@ Imports System.Drawing.Printing
 Partial Public Class frmCalculator
     Inherits System.Windows.Forms.Form
 
+    ' The last Step 3 result, read by the printout.
+    Dim TotalDVI As Double
+    Dim TotalDollar As Double
+
     ''' <summary>
     ''' Draws the whole appraisal on a single page at x = 100. Lines start at y = 100 and step 30
     ''' apart, so the last line sits at 800. Every value is read from the controls as they are now.
