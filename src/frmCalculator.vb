@@ -112,7 +112,7 @@ Partial Public Class frmCalculator
     ''' Switches to the results view and computes the score. The total is the sum of eight parts:
     ''' length, words, industry, applicability, population, spelling, abbreviations and hyphens.
     ''' </summary>
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click, btnCalculate.Click
         TableLayoutPanel1.Visible = False
         GroupBox1.Visible = False
         TableLayoutPanel2.Visible = False
@@ -273,7 +273,7 @@ Partial Public Class frmCalculator
     ''' For a mouse click, Click is raised before MouseClick. The box hidden here is therefore shown
     ''' again by txtNumber_MouseClick.
     ''' </summary>
-    Private Sub txtNumber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNumber.Click
+    Private Sub txtNumber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNumber.Click, txtName.Click, txtUrl.Click, txtComments.Click, ComboBox1.Click
         txtFloating.Visible = False
     End Sub
 
@@ -294,6 +294,35 @@ Partial Public Class frmCalculator
         txtFloating.Height = txtNumber.Height
         txtFloating.Top = txtNumber.Top + 44 + Val(TableLayoutPanel1.Top) - 3
 
+    End Sub
+
+    ''' <summary>
+    ''' Lays the floating box over txtName, txtUrl or txtComments as txtNumber_MouseClick does for
+    ''' txtNumber. txtUrl sits inside Panel18, so Panel18's place is added to its own.
+    ''' </summary>
+    Private Sub txtName_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtName.MouseClick, txtUrl.MouseClick, txtComments.MouseClick
+        Dim field As TextBox = sender
+        Dim place As Point = field.Location
+        If field.Parent Is Panel18 Then place.Offset(Panel18.Location)
+        txtFloating.Tag = field.Name
+        txtFloating.Text = field.Text
+        txtFloating.Visible = True
+        txtFloating.Focus()
+        txtFloating.Left = place.X + 39
+        txtFloating.Width = field.Width
+        txtFloating.Height = field.Height
+        txtFloating.Top = place.Y + 44 + Val(TableLayoutPanel1.Top) - 3
+    End Sub
+
+    ''' <summary>
+    ''' What is typed in the floating box goes into the field that its Tag names.
+    ''' </summary>
+    Private Sub txtFloating_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFloating.TextChanged
+        If txtFloating.Tag IsNot Nothing Then Me.Controls.Find(txtFloating.Tag, True)(0).Text = txtFloating.Text
+    End Sub
+
+    Private Sub txtNumber_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNumber.TextChanged
+        ToolStripStatusLabel1.Text = "Appraisal Number: " & txtNumber.Text
     End Sub
 
     Private Sub btnA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnA.Click
@@ -753,6 +782,23 @@ Partial Public Class frmCalculator
     Private Sub btnH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnH.Click
         txtFloating.Focus()
         SendKeys.Send(btnH.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The other letter, punctuation and keypad keys send their caption, as btnA_Click and
+    ''' btn1_Click do.
+    ''' </summary>
+    Private Sub btnKey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJ.Click, btnK.Click, btnL.Click, btnZ.Click, btnX.Click, btnC.Click, btnV.Click, btnB.Click, btnN.Click, btnM.Click, btnSemi.Click, btnComma.Click, btnPeriod.Click, btnSlash.Click, btn0.Click, btn2.Click, btn3.Click, btn4.Click, btn5.Click, btn6.Click, btn7.Click, btn8.Click, btn9.Click, btnDecimal.Click, btnPlus.Click
+        txtFloating.Focus()
+        SendKeys.Send(sender.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Types a space only once the floating box has focus: a space sent to the Space key itself
+    ''' would click it again.
+    ''' </summary>
+    Private Sub btnSpace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSpace.Click
+        If txtFloating.Focus() Then SendKeys.Send(" ")
     End Sub
 
 End Class
