@@ -801,4 +801,100 @@ Partial Public Class frmCalculator
         If txtFloating.Focus() Then SendKeys.Send(" ")
     End Sub
 
+    ''' <summary>
+    ''' Prints the page that PrintPageHandler draws, on the printer chosen in PrintDialog1.
+    ''' </summary>
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click, btnPrint2.Click
+        PrintDialog1.Document = New PrintDocument
+        AddHandler PrintDialog1.Document.PrintPage, AddressOf PrintPageHandler
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then PrintDialog1.Document.Print()
+    End Sub
+
+    ''' <summary>
+    ''' Writes every Step 1 and Step 2 entry and the last Step 3 result to a text file, one
+    ''' "name: value" line each, in the order that btnLoad_Click reads them back.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click, btnSave2.Click
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim industry As RadioButton = Panel2.Controls.OfType(Of RadioButton)().First(Function(opt) opt.Checked)
+        IO.File.WriteAllLines(SaveFileDialog1.FileName, New String() { _
+            "Appraisal Number: " & txtNumber.Text, _
+            "Appraiser's Name: " & txtName.Text, _
+            "Domain Name: " & txtUrl.Text, _
+            "Extension: " & ComboBox1.Text, _
+            "Comments: " & txtComments.Text, _
+            "Industry: " & industry.Text, _
+            "Spelling: " & NumericSpelling.Value, _
+            "Applicability: " & NumericApplicability.Value, _
+            "Word Count: " & NumericWordCount.Value, _
+            "Population: " & NumericPopulation.Value, _
+            "Abbreviations: " & RadioAbbreviations.Checked, _
+            "Hyphenations: " & RadioHyphenations.Checked, _
+            "Domain DVI Value: " & Val(TotalDVI), _
+            "Domain Estimated Value: $" & Val(TotalDollar)})
+    End Sub
+
+    ''' <summary>
+    ''' Puts back every entry of a file that btnSave_Click wrote, so that Step 3 gives the saved DVI
+    ''' and value again.
+    ''' </summary>
+    Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim values() As String = IO.File.ReadAllLines(OpenFileDialog1.FileName).Select(Function(line) line.Substring(line.IndexOf(": ") + 2)).ToArray()
+        txtNumber.Text = values(0)
+        txtName.Text = values(1)
+        txtUrl.Text = values(2)
+        ComboBox1.Text = values(3)
+        txtComments.Text = values(4)
+        For Each opt As RadioButton In Panel2.Controls
+            opt.Checked = (opt.Text = values(5))
+        Next
+        NumericSpelling.Value = values(6)
+        NumericApplicability.Value = values(7)
+        NumericWordCount.Value = values(8)
+        NumericPopulation.Value = values(9)
+        RadioAbbreviations.Checked = values(10)
+        RadioButton13.Checked = Not RadioAbbreviations.Checked
+        RadioHyphenations.Checked = values(11)
+        RadioButton1.Checked = Not RadioHyphenations.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Puts the full domain, its DVI and its estimated value on the clipboard, worded as on the
+    ''' printout.
+    ''' </summary>
+    Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click, btnExport2.Click
+        Clipboard.SetText("Domain Value Index (DVI) for: www." & txtUrl.Text & "." & ComboBox1.Text & vbCrLf & "Domain DVI Value: " & Val(TotalDVI) & vbCrLf & "Domain Estimated Value: $" & Val(TotalDollar))
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Each question mark explains the entry or action beside it.
+    ''' </summary>
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click, PictureBox2.Click, PictureBox3.Click, PictureBox4.Click, PictureBox5.Click, PictureBox6.Click, PictureBox7.Click, PictureBox8.Click, PictureBox9.Click
+        Select Case sender.Name
+            Case "PictureBox1"
+                MsgBox("Spelling: rate from 0 to 100 how easily the domain name is spelled. The Spelling Score is twice that rating, so 50 gives 100 points.")
+            Case "PictureBox2"
+                MsgBox("Applicability: rate from 0 to 100 how well the domain name fits its industry. The Applicability Score is twice that rating, so 50 gives 100 points.")
+            Case "PictureBox3"
+                MsgBox("Word Count: the number of words in the domain name. Each word costs 20 points from 200, so three words score 140 and ten words score 0.")
+            Case "PictureBox4"
+                MsgBox("Population: rate from 0 to 100 how many people would look for the domain name. The Population Score is twice that rating, so 50 gives 100 points.")
+            Case "PictureBox5"
+                MsgBox("DVI (Domain Value Index): the sum of the eight scores of Step 3: character count, word count, industry, applicability, population, spelling, abbreviation and hyphenation.")
+            Case "PictureBox6"
+                MsgBox("Estimated Value: the DVI times $15 for a .com domain. The other extensions get part of that rate: .net and .mobi 90%, .org 80%, .biz 70%, .info 60% and .name 50%.")
+            Case "PictureBox7"
+                MsgBox("Save Results: writes every entry of Steps 1 and 2 and the calculated DVI and value to a text file, which Load puts back.")
+            Case "PictureBox8"
+                MsgBox("Print Results: prints the domain, every entry and the calculated DVI and value on the printer that you choose.")
+            Case "PictureBox9"
+                MsgBox("Export to Clipboard: copies the domain, its DVI and its estimated value to the clipboard, to paste into an auction listing.")
+        End Select
+    End Sub
+
 End Class
