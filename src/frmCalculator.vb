@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 Partial Public Class frmCalculator
     Inherits System.Windows.Forms.Form
 
-    ' The last Step 3 result, read by the printout.
+    ' The last Step 3 result, read by the printout, Save and Export.
     Dim TotalDVI As Double
     Dim TotalDollar As Double
 
