@@ -15,36 +15,38 @@ Partial Public Class frmCalculator
     ''' </summary>
     Private Sub PrintPageHandler(ByVal sender As Object, ByVal args As PrintPageEventArgs)
 
-        ' The title rebuilds the full address from the name box and the extension box, so the name
-        ' box is expected to hold the name without a prefix or extension.
-        args.Graphics.DrawString("Domain Value Index (DVI) for: www." & txtUrl.Text & "." & ComboBox1.Text, New Font("Arial", 14, FontStyle.Bold), Brushes.Black, 100, 100)
-        args.Graphics.DrawString("Appraisal Number: " & txtNumber.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 140)
-        args.Graphics.DrawString("Appraiser's Name: " & txtName.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 170)
-        args.Graphics.DrawString("Comments: " & txtComments.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 200)
-        ' Each industry line prints the option's Boolean state, which shows as True or False, not
-        ' the industry's score.
-        args.Graphics.DrawString("Business Industry: " & optBusiness.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 230)
-        args.Graphics.DrawString("General Industry: " & optGeneral.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 260)
-        args.Graphics.DrawString("Adult Industry: " & optAdult.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 290)
-        args.Graphics.DrawString("Personal Industry: " & optPersonal.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 320)
-        args.Graphics.DrawString("Hobby Industry: " & optHobby.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 350)
-        args.Graphics.DrawString("News Industry: " & optNews.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 380)
-        args.Graphics.DrawString("Entertainment Industry: " & optEntertainment.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 410)
-        args.Graphics.DrawString("Science Industry: " & optScience.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 440)
-        args.Graphics.DrawString("Travel Industry: " & optTravel.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 470)
-        args.Graphics.DrawString("Sports Industry: " & optSports.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 500)
-        args.Graphics.DrawString("Affiliate Industry: " & optAffiliate.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 530)
-        args.Graphics.DrawString("Portal Industry: " & optPortal.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 560)
-        args.Graphics.DrawString("Spelling: " & NumericSpelling.Value, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 590)
-        args.Graphics.DrawString("Applicability: " & NumericApplicability.Value, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 620)
-        args.Graphics.DrawString("Word Count: " & NumericWordCount.Value, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 650)
-        args.Graphics.DrawString("Population: " & NumericPopulation.Value, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 680)
-        args.Graphics.DrawString("Abbreviations: " & RadioAbbreviations.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 710)
-        args.Graphics.DrawString("Hyphenations: " & RadioHyphenations.Checked, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 740)
-        ' TotalDVI and TotalDollar are only set by ToolStripButton3_Click. Printing before that
-        ' handler runs prints whatever those fields already hold.
-        args.Graphics.DrawString("Domain DVI Value: " & Val(TotalDVI), New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 770)
-        args.Graphics.DrawString("Domain Estimated Value: $" & Val(TotalDollar), New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 100, 800)
+        Using titleFont As New Font("Arial", 14, FontStyle.Bold), lineFont As New Font("Arial", 12, FontStyle.Regular)
+            ' The title rebuilds the full address from the name box and the extension box, so the name
+            ' box is expected to hold the name without a prefix or extension.
+            args.Graphics.DrawString("Domain Value Index (DVI) for: www." & txtUrl.Text & "." & ComboBox1.Text, titleFont, Brushes.Black, 100, 100)
+            args.Graphics.DrawString("Appraisal Number: " & txtNumber.Text, lineFont, Brushes.Black, 100, 140)
+            args.Graphics.DrawString("Appraiser's Name: " & txtName.Text, lineFont, Brushes.Black, 100, 170)
+            args.Graphics.DrawString("Comments: " & txtComments.Text, lineFont, Brushes.Black, 100, 200)
+            ' Each industry line prints the option's Boolean state, which shows as True or False, not
+            ' the industry's score.
+            args.Graphics.DrawString("Business Industry: " & optBusiness.Checked, lineFont, Brushes.Black, 100, 230)
+            args.Graphics.DrawString("General Industry: " & optGeneral.Checked, lineFont, Brushes.Black, 100, 260)
+            args.Graphics.DrawString("Adult Industry: " & optAdult.Checked, lineFont, Brushes.Black, 100, 290)
+            args.Graphics.DrawString("Personal Industry: " & optPersonal.Checked, lineFont, Brushes.Black, 100, 320)
+            args.Graphics.DrawString("Hobby Industry: " & optHobby.Checked, lineFont, Brushes.Black, 100, 350)
+            args.Graphics.DrawString("News Industry: " & optNews.Checked, lineFont, Brushes.Black, 100, 380)
+            args.Graphics.DrawString("Entertainment Industry: " & optEntertainment.Checked, lineFont, Brushes.Black, 100, 410)
+            args.Graphics.DrawString("Science Industry: " & optScience.Checked, lineFont, Brushes.Black, 100, 440)
+            args.Graphics.DrawString("Travel Industry: " & optTravel.Checked, lineFont, Brushes.Black, 100, 470)
+            args.Graphics.DrawString("Sports Industry: " & optSports.Checked, lineFont, Brushes.Black, 100, 500)
+            args.Graphics.DrawString("Affiliate Industry: " & optAffiliate.Checked, lineFont, Brushes.Black, 100, 530)
+            args.Graphics.DrawString("Portal Industry: " & optPortal.Checked, lineFont, Brushes.Black, 100, 560)
+            args.Graphics.DrawString("Spelling: " & NumericSpelling.Value, lineFont, Brushes.Black, 100, 590)
+            args.Graphics.DrawString("Applicability: " & NumericApplicability.Value, lineFont, Brushes.Black, 100, 620)
+            args.Graphics.DrawString("Word Count: " & NumericWordCount.Value, lineFont, Brushes.Black, 100, 650)
+            args.Graphics.DrawString("Population: " & NumericPopulation.Value, lineFont, Brushes.Black, 100, 680)
+            args.Graphics.DrawString("Abbreviations: " & RadioAbbreviations.Checked, lineFont, Brushes.Black, 100, 710)
+            args.Graphics.DrawString("Hyphenations: " & RadioHyphenations.Checked, lineFont, Brushes.Black, 100, 740)
+            ' TotalDVI and TotalDollar are only set by ToolStripButton3_Click. Printing before that
+            ' handler runs prints whatever those fields already hold.
+            args.Graphics.DrawString("Domain DVI Value: " & Val(TotalDVI), lineFont, Brushes.Black, 100, 770)
+            args.Graphics.DrawString("Domain Estimated Value: $" & Val(TotalDollar), lineFont, Brushes.Black, 100, 800)
+        End Using
 
     End Sub
     ''' <summary>
