@@ -44,8 +44,8 @@ Partial Public Class frmCalculator
             args.Graphics.DrawString("Hyphenations: " & RadioHyphenations.Checked, lineFont, Brushes.Black, 100, 740)
             ' TotalDVI and TotalDollar are only set by ToolStripButton3_Click. Printing before that
             ' handler runs prints whatever those fields already hold.
-            args.Graphics.DrawString("Domain DVI Value: " & Val(TotalDVI), lineFont, Brushes.Black, 100, 770)
-            args.Graphics.DrawString("Domain Estimated Value: $" & Val(TotalDollar), lineFont, Brushes.Black, 100, 800)
+            args.Graphics.DrawString("Domain DVI Value: " & TotalDVI, lineFont, Brushes.Black, 100, 770)
+            args.Graphics.DrawString("Domain Estimated Value: $" & TotalDollar, lineFont, Brushes.Black, 100, 800)
         End Using
 
     End Sub
@@ -125,7 +125,7 @@ Partial Public Class frmCalculator
 
         ' Shorter names score higher, at 2 points off per character from 200. A 10-character name
         ' scores 180 and a 100-character name scores 0. Anything longer goes negative.
-        txtCharacterCount.Text = 200 - 2 * Val(txtUrl.TextLength)
+        txtCharacterCount.Text = 200 - 2 * txtUrl.TextLength
         ' Each word costs 20 points from 200. Three words score 140 and ten words score 0.
         txtWordCount.Text = 200 - 20 * Val(NumericWordCount.Value)
 
@@ -191,57 +191,57 @@ Partial Public Class frmCalculator
         TotalDVI = Val(txtCharacterCount.Text) + Val(txtWordCount.Text) + Val(txtIndustryScore.Text) + Val(txtApplicabilityScore.Text) + Val(txtPopulationScore.Text) + Val(txtSpellingScore.Text) + Val(txtAbbreviationScore.Text) + Val(txtHyphenationScore.Text)
 
         'response text display for total sum of points
-        lblDVI.Text = "Total Score DVI (Domain Value Index) = " & Val(TotalDVI)
+        lblDVI.Text = "Total Score DVI (Domain Value Index) = " & TotalDVI
 
         'math for estimated value conversion with user option set to .COM domain value
         If ComboBox1.Text = "com" Then
             ' .com is the base rate of 15 dollars per DVI point. A DVI of 600 gives $9000. The
             ' other extensions scale this same rate by a fraction. If the extension matches none
             ' of the listed values, TotalDollar keeps its previous value.
-            TotalDollar = Val(TotalDVI) * 15
+            TotalDollar = TotalDVI * 15
         End If
 
         If ComboBox1.Text = "net" Then
             ' .net is worth 90% of .com, so a DVI of 600 gives $8100.
-            TotalDollar = Val(TotalDVI) * 15 * 0.9
+            TotalDollar = TotalDVI * 15 * 0.9
         End If
 
         If ComboBox1.Text = "info" Then
             ' .info is worth 60% of .com, so a DVI of 600 gives $5400.
-            TotalDollar = Val(TotalDVI) * 15 * 0.6
+            TotalDollar = TotalDVI * 15 * 0.6
         End If
 
         'math for estimated value conversion with user option set to .ORG domain value
         If ComboBox1.Text = "org" Then
             ' A DVI of 600 gives $7200.
-            TotalDollar = Val(TotalDVI) * 15 * 0.8
+            TotalDollar = TotalDVI * 15 * 0.8
         End If
 
         'math for estimated value conversion with user option set to .BIZ domain value
         If ComboBox1.Text = "biz" Then
             ' A DVI of 600 gives $6300.
-            TotalDollar = Val(TotalDVI) * 15 * 0.7
+            TotalDollar = TotalDVI * 15 * 0.7
         End If
 
         'math for estimated value conversion with user option set to .NAME domain value
         If ComboBox1.Text = "name" Then
             ' A DVI of 600 gives $4500.
-            TotalDollar = Val(TotalDVI) * 15 * 0.5
+            TotalDollar = TotalDVI * 15 * 0.5
         End If
 
         'math for estimated value conversion with user option set to .MOBI domain value
         If ComboBox1.Text = "mobi" Then
             ' .mobi uses the same 90% factor as .net.
-            TotalDollar = Val(TotalDVI) * 15 * 0.9
+            TotalDollar = TotalDVI * 15 * 0.9
         End If
 
         'response text display for estimated value conversion
-        lblValue.Text = "." & ComboBox1.Text & " Estimated Value $" & Val(TotalDollar)
+        lblValue.Text = "." & ComboBox1.Text & " Estimated Value $" & TotalDollar
 
         ' The totals are copied into text boxes so the results view shows the same figures as the
         ' labels.
-        txtDVI.Text = Val(TotalDVI)
-        txtValue.Text = Val(TotalDollar)
+        txtDVI.Text = TotalDVI
+        txtValue.Text = TotalDollar
     End Sub
 
     ''' <summary>
@@ -294,7 +294,7 @@ Partial Public Class frmCalculator
         txtFloating.Left = txtNumber.Left + 39
         txtFloating.Width = txtNumber.Width
         txtFloating.Height = txtNumber.Height
-        txtFloating.Top = txtNumber.Top + 44 + Val(TableLayoutPanel1.Top) - 3
+        txtFloating.Top = txtNumber.Top + 44 + TableLayoutPanel1.Top - 3
 
     End Sub
 
@@ -313,7 +313,7 @@ Partial Public Class frmCalculator
         txtFloating.Left = place.X + 39
         txtFloating.Width = field.Width
         txtFloating.Height = field.Height
-        txtFloating.Top = place.Y + 44 + Val(TableLayoutPanel1.Top) - 3
+        txtFloating.Top = place.Y + 44 + TableLayoutPanel1.Top - 3
     End Sub
 
     ''' <summary>
@@ -832,8 +832,8 @@ Partial Public Class frmCalculator
             "Population: " & NumericPopulation.Value, _
             "Abbreviations: " & RadioAbbreviations.Checked, _
             "Hyphenations: " & RadioHyphenations.Checked, _
-            "Domain DVI Value: " & Val(TotalDVI), _
-            "Domain Estimated Value: $" & Val(TotalDollar)})
+            "Domain DVI Value: " & TotalDVI, _
+            "Domain Estimated Value: $" & TotalDollar})
     End Sub
 
     ''' <summary>
@@ -866,7 +866,7 @@ Partial Public Class frmCalculator
     ''' printout.
     ''' </summary>
     Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click, btnExport2.Click
-        Clipboard.SetText("Domain Value Index (DVI) for: www." & txtUrl.Text & "." & ComboBox1.Text & vbCrLf & "Domain DVI Value: " & Val(TotalDVI) & vbCrLf & "Domain Estimated Value: $" & Val(TotalDollar))
+        Clipboard.SetText("Domain Value Index (DVI) for: www." & txtUrl.Text & "." & ComboBox1.Text & vbCrLf & "Domain DVI Value: " & TotalDVI & vbCrLf & "Domain Estimated Value: $" & TotalDollar)
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
