@@ -53,7 +53,7 @@ Partial Public Class frmCalculator
     ''' Opens on the entry view only. Panel17 is not set here, so its designer visibility stands
     ''' until a toolbar button changes it.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCalculator_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = "Domain Value Calculator " & Chr(&HA9) & " 2007 Bluefield Apps"
 
